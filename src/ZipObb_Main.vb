@@ -21,9 +21,6 @@ Public Class ZipObb_Main
         Dim Format As String
 
         Format = FormatType.Text
-        ' This shows the value before this tick's increment, so the label trails the bar by one
-        ' step.
-        Percentage.Text = ProgressBar1.Value
         Cancel.Enabled = True
         If Timer1.Enabled = True Then
 
@@ -58,6 +55,7 @@ Public Class ZipObb_Main
                 End If
             End If
         End If
+        Percentage.Text = ProgressBar1.Value
     End Sub
 
     'load registration status and set the form title accordingly
