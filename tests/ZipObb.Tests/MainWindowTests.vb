@@ -5,8 +5,7 @@ Imports System.Reflection
 Public Class MainWindowTests
 
     Private Shared Function NewPath(name As String) As String
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "zipobb-" & Guid.NewGuid().ToString("N") & name)
-        Return path
+        Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & name)
     End Function
 
     <Fact>
