@@ -31,14 +31,18 @@ Public Class ZipObb_Main
                 ' about 10 seconds at the timer's default 100 ms interval.
                 If ProgressBar1.Value = 100 Then
                     Dim rename As String = Mid(FilenameBox.Text, 1, Len(FilenameBox.Text) - 4)
-                    ' The file bytes are copied unchanged; the chosen format only names the
-                    ' destination and the message.
-                    FileCopy(FilenameBox.Text, DestinationBar.Text)
                     Timer1.Stop()
                     ProgressBar1.Value = 0
                     Cancel.Enabled = False
                     Percentage.Text = ProgressBar1.Value
-                    MsgBox("Convert Complete")
+                    ' The file bytes are copied unchanged; the chosen format only names the
+                    ' destination and the message.
+                    Try
+                        FileCopy(FilenameBox.Text, DestinationBar.Text)
+                        MsgBox("Convert Complete")
+                    Catch ex As Exception
+                        MsgBox("Convert failed: " + ex.Message)
+                    End Try
                 End If
             Else
                 ' 100 is a multiple of 4, so this step also lands exactly on 100, after 25 ticks
@@ -46,12 +50,16 @@ Public Class ZipObb_Main
                 ProgressBar1.Increment(4)
                 If ProgressBar1.Value = 100 Then
                     Dim rename As String = Mid(FilenameBox.Text, 1, Len(FilenameBox.Text) - 4)
-                    FileCopy(FilenameBox.Text, DestinationBar.Text)
                     Timer1.Stop()
                     ProgressBar1.Value = 0
                     Cancel.Enabled = False
                     Percentage.Text = ProgressBar1.Value
-                    MsgBox("Convert Complete")
+                    Try
+                        FileCopy(FilenameBox.Text, DestinationBar.Text)
+                        MsgBox("Convert Complete")
+                    Catch ex As Exception
+                        MsgBox("Convert failed: " + ex.Message)
+                    End Try
                 End If
             End If
         End If

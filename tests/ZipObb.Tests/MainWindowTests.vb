@@ -100,6 +100,11 @@ Public Class MainWindowTests
             Assert.Equal("Convert Complete", program.Answer())
             Assert.Equal(File.ReadAllBytes(source), File.ReadAllBytes(destination))
             Assert.Equal({"0", "0", "False"}, program.OnUi(Function() {CStr(main.ProgressBar1.Value), main.Percentage.Text, CStr(main.Timer1.Enabled)}))
+            File.Delete(source)
+            program.Click(main.Convert)
+            program.Answer()
+            Assert.StartsWith("Convert failed", program.Answer())
+            Assert.Equal({"0", "0", "False"}, program.OnUi(Function() {CStr(main.ProgressBar1.Value), main.Percentage.Text, CStr(main.Timer1.Enabled)}))
         End Using
     End Sub
 
