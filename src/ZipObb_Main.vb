@@ -4,23 +4,16 @@ Public Class ZipObb_Main
 
     'determine file for selected file
     Private Sub OpenFile_FileOk(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFile.FileOk
-        Dim strFileName As String
-        strFileName = OpenFile.FileName
-        FilenameBox.Text = strFileName
+        FilenameBox.Text = OpenFile.FileName
     End Sub
 
     'determine destination for selected file using save file dialog
     Private Sub SaveFile_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFile.FileOk
-        Dim Name As String
-        Name = SaveFile.FileName
-        DestinationBar.Text = Name
+        DestinationBar.Text = SaveFile.FileName
     End Sub
 
     'convert file using timer so that progress bar is smooth
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
-        Dim Format As String
-
-        Format = FormatType.Text
         Cancel.Enabled = True
         If Timer1.Enabled = True Then
 
@@ -30,7 +23,6 @@ Public Class ZipObb_Main
                 ' The copy runs only when Value lands exactly on 100; from 0 this takes 100 ticks,
                 ' about 10 seconds at the timer's default 100 ms interval.
                 If ProgressBar1.Value = 100 Then
-                    Dim rename As String = Mid(FilenameBox.Text, 1, Len(FilenameBox.Text) - 4)
                     Timer1.Stop()
                     ProgressBar1.Value = 0
                     Cancel.Enabled = False
@@ -49,7 +41,6 @@ Public Class ZipObb_Main
                 ' (about 2.5 seconds).
                 ProgressBar1.Increment(4)
                 If ProgressBar1.Value = 100 Then
-                    Dim rename As String = Mid(FilenameBox.Text, 1, Len(FilenameBox.Text) - 4)
                     Timer1.Stop()
                     ProgressBar1.Value = 0
                     Cancel.Enabled = False
@@ -94,12 +85,10 @@ Public Class ZipObb_Main
 
         Dim FileList() As String
         Dim cFile As String
-        Dim strFileName As Object
         FileList = e.Data.GetData(DataFormats.FileDrop)
         ' When several files are dropped, only the last one stays in the box.
         For Each cFile In FileList
-            strFileName = GetFileName(cFile)
-            FilenameBox.Text = strFileName
+            FilenameBox.Text = GetFileName(cFile)
         Next
     End Sub
 
@@ -111,9 +100,6 @@ Public Class ZipObb_Main
 
     'start converting
     Private Sub Convert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Convert.Click
-        Dim Name As String
-
-        Name = FilenameBox.Text
         If FilenameBox.Text = "" Then
             MsgBox("No Zip/OBB is Selected")
         ElseIf DestinationBar.Text = "" Then
