@@ -88,13 +88,12 @@ Public Class ZipObb_Main
         FileList = e.Data.GetData(DataFormats.FileDrop)
         ' When several files are dropped, only the last one stays in the box.
         For Each cFile In FileList
-            FilenameBox.Text = GetFileName(cFile)
+            FilenameBox.Text = GetFullPath(cFile)
         Next
     End Sub
 
-    Public Function GetFileName(ByVal path As String) As Object
-        ' This returns the full path, not just the name; a relative path resolves against the
-        ' current directory.
+    Public Function GetFullPath(ByVal path As String) As String
+        ' A relative path resolves against the current directory.
         Return System.IO.Path.GetFullPath(path)
     End Function
 
