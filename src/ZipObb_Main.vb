@@ -20,9 +20,9 @@ Public Class ZipObb_Main
             'if unregistered increase by one, else increase by four
             If My.Settings.IsRegistered = False Then
                 ProgressBar1.Increment(1)
-                ' The copy runs only when Value lands exactly on 100; from 0 this takes 100 ticks,
-                ' about 10 seconds at the timer's default 100 ms interval.
-                If ProgressBar1.Value = 100 Then
+                ' The copy runs when Value reaches the bar's Maximum of 100; from 0 this takes
+                ' 100 ticks, about 10 seconds at the timer's default 100 ms interval.
+                If ProgressBar1.Value = ProgressBar1.Maximum Then
                     Timer1.Stop()
                     ProgressBar1.Value = 0
                     Cancel.Enabled = False
@@ -37,10 +37,10 @@ Public Class ZipObb_Main
                     End Try
                 End If
             Else
-                ' 100 is a multiple of 4, so this step also lands exactly on 100, after 25 ticks
-                ' (about 2.5 seconds).
+                ' 100 is a multiple of 4, so this step also lands exactly on the Maximum, after
+                ' 25 ticks (about 2.5 seconds).
                 ProgressBar1.Increment(4)
-                If ProgressBar1.Value = 100 Then
+                If ProgressBar1.Value = ProgressBar1.Maximum Then
                     Timer1.Stop()
                     ProgressBar1.Value = 0
                     Cancel.Enabled = False
