@@ -39,7 +39,7 @@ Partial Class ZipObb_Main
         Me.FilenameBox = New System.Windows.Forms.TextBox()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.DestinationBar = New System.Windows.Forms.TextBox()
+        Me.DestinationBox = New System.Windows.Forms.TextBox()
         Me.SaveFile = New System.Windows.Forms.SaveFileDialog()
         Me.Percentage = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
@@ -110,12 +110,12 @@ Partial Class ZipObb_Main
         Me.Label3.TabIndex = 10
         Me.Label3.Text = "Destination :"
         '
-        'DestinationBar
+        'DestinationBox
         '
-        Me.DestinationBar.Location = New System.Drawing.Point(80, 35)
-        Me.DestinationBar.Name = "DestinationBar"
-        Me.DestinationBar.Size = New System.Drawing.Size(178, 20)
-        Me.DestinationBar.TabIndex = 11
+        Me.DestinationBox.Location = New System.Drawing.Point(80, 35)
+        Me.DestinationBox.Name = "DestinationBox"
+        Me.DestinationBox.Size = New System.Drawing.Size(178, 20)
+        Me.DestinationBox.TabIndex = 11
         '
         'Percentage
         '
@@ -260,7 +260,7 @@ Partial Class ZipObb_Main
         Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Percentage)
-        Me.Controls.Add(Me.DestinationBar)
+        Me.Controls.Add(Me.DestinationBox)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.FilenameBox)
         Me.Controls.Add(Me.Label2)
@@ -286,7 +286,7 @@ Partial Class ZipObb_Main
     Friend WithEvents FilenameBox As System.Windows.Forms.TextBox
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents DestinationBar As System.Windows.Forms.TextBox
+    Friend WithEvents DestinationBox As System.Windows.Forms.TextBox
     Friend WithEvents SaveFile As System.Windows.Forms.SaveFileDialog
     Friend WithEvents Percentage As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label

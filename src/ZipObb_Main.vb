@@ -9,7 +9,7 @@ Public Class ZipObb_Main
 
     'determine destination for selected file using save file dialog
     Private Sub SaveFile_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFile.FileOk
-        DestinationBar.Text = SaveFile.FileName
+        DestinationBox.Text = SaveFile.FileName
     End Sub
 
     'convert file using timer so that progress bar is smooth
@@ -30,7 +30,7 @@ Public Class ZipObb_Main
                     ' The file bytes are copied unchanged; the chosen format only names the
                     ' destination and the message.
                     Try
-                        FileCopy(FilenameBox.Text, DestinationBar.Text)
+                        FileCopy(FilenameBox.Text, DestinationBox.Text)
                         MsgBox("Convert Complete")
                     Catch ex As Exception
                         MsgBox("Convert failed: " + ex.Message)
@@ -46,7 +46,7 @@ Public Class ZipObb_Main
                     Cancel.Enabled = False
                     Percentage.Text = ProgressBar1.Value
                     Try
-                        FileCopy(FilenameBox.Text, DestinationBar.Text)
+                        FileCopy(FilenameBox.Text, DestinationBox.Text)
                         MsgBox("Convert Complete")
                     Catch ex As Exception
                         MsgBox("Convert failed: " + ex.Message)
@@ -101,7 +101,7 @@ Public Class ZipObb_Main
     Private Sub Convert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Convert.Click
         If FilenameBox.Text = "" Then
             MsgBox("No Zip/OBB is Selected")
-        ElseIf DestinationBar.Text = "" Then
+        ElseIf DestinationBox.Text = "" Then
             MsgBox("Select destination first.")
         Else
             ' MsgBox with only an OK button returns MsgBoxResult.Ok (1), which converts to True,

@@ -61,7 +61,7 @@ Public Class MainWindowTests
             Dim main = program.Main
             program.Click(main.Browse2)
             program.AnswerFileDialog("Select Destination", destination, 2)
-            Assert.Equal({destination, ".zip"}, program.OnUi(Function() {main.DestinationBar.Text, main.FormatType.Text}))
+            Assert.Equal({destination, ".zip"}, program.OnUi(Function() {main.DestinationBox.Text, main.FormatType.Text}))
         End Using
     End Sub
 
@@ -69,12 +69,12 @@ Public Class MainWindowTests
     Public Sub ConvertRefusesEmptyBoxesAndStartsNothing()
         Using program As New RunningProgram()
             Dim main = program.Main
-            program.OnUi(Sub() main.DestinationBar.Text = NewPath(".zip"))
+            program.OnUi(Sub() main.DestinationBox.Text = NewPath(".zip"))
             program.Click(main.Convert)
             Assert.Equal("No Zip/OBB is Selected", program.Answer())
             program.OnUi(Sub()
                              main.FilenameBox.Text = NewPath(".obb")
-                             main.DestinationBar.Text = ""
+                             main.DestinationBox.Text = ""
                          End Sub)
             program.Click(main.Convert)
             Assert.Equal("Select destination first.", program.Answer())
@@ -117,7 +117,7 @@ Public Class MainWindowTests
             Dim main = program.Main
             program.OnUi(Sub()
                              main.FilenameBox.Text = source
-                             main.DestinationBar.Text = destination
+                             main.DestinationBox.Text = destination
                          End Sub)
             program.Click(main.Convert)
             program.Answer()
